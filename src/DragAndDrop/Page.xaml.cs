@@ -62,18 +62,18 @@ namespace DragAndDrop
         private void OnDragInfo(object sender, DragDropEventArgs e)
         {
             // A drag starts on a ListBoxItem container, and the ListBox that owns it gives the
-            // source collection.
+            // source collection; a drag from anything else has none.
             ListBoxItem draggedItem = e.Options.Source as ListBoxItem;
             ListBox draggedItemParent = 
               ItemsControl.ItemsControlFromItemContainer(draggedItem) as 
               ListBox;
-            IList<Picture> pictures = draggedItemParent.ItemsSource as IList<Picture>;
+            IList<Picture> pictures = draggedItemParent == null ? null : draggedItemParent.ItemsSource as IList<Picture>;
             Picture picture = e.Options.Payload as Picture;
             if (e.Options.Status == DragStatus.DropComplete)
             {
                 // This removal on DropComplete, together with the add in OnDropInfo, moves the
                 // picture. The Contains check skips a payload that is no longer in the source.
-                if (picture != null && pictures.Contains(picture))
+                if (picture != null && pictures != null && pictures.Contains(picture))
                 {
                     pictures.Remove(picture);
                 }
@@ -119,8 +119,8 @@ namespace DragAndDrop
             {
                 IList<Picture> pictures = destinationItemsControl.ItemsSource as IList<Picture>;
                 Picture pictureToAdd = e.Options.Payload as Picture;
-                //Do not allow to drop the item if it is already in the destination.
-                e.QueryResult = pictureToAdd != null && !pictures.Contains(pictureToAdd);
+                //Do not allow to drop the item if it is already in the destination, or if the destination holds no pictures.
+                e.QueryResult = pictureToAdd != null && pictures != null && !pictures.Contains(pictureToAdd);
             }
         }
 
