@@ -49,7 +49,6 @@ Public Class Form1
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         pl = 1
         Label3.Text = "Spieler 1 :"
-        pl = 1
         Beep()
         ' Each If stands alone, so a later match overwrites an earlier message. If both checked
         ' marks have a line, the computer message is shown.
@@ -111,7 +110,6 @@ Public Class Form1
 
         pl = 2
         Label3.Text = "Spieler 2 :"
-        pl = 2
         Beep()
         ' The order of the eight lines differs from Button1_Click but covers the same set: three
         ' screen rows, three columns and two diagonals.
@@ -275,8 +273,6 @@ Public Class Form1
     ''' </summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
-        z = z
-        pl = 3
         pl = 3
         Beep()
 
