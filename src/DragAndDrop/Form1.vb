@@ -1,6 +1,6 @@
 Namespace DragAndDrop
 Public Class Form1
-    Dim a, b, c, d, j, f, g, h, i, z As Double
+    Dim owner1, owner2, owner3, owner4, owner5, owner6, owner7, owner8, owner9, computerStep As Double
     Dim Fotki(3) As String
     Dim pl As Double
     ''' <summary>
@@ -36,9 +36,9 @@ Public Class Form1
         ' has been pressed, pl is 0, so a click only redraws the empty picture.
         PictureBox1.ImageLocation = Fotki(pl)
         ' Stores the owner code (1, 2 or 3) for this cell in its own field.
-        If pl = 1 Then a = 1
-        If pl = 2 Then a = 2
-        If pl = 3 Then a = 3
+        If pl = 1 Then owner1 = 1
+        If pl = 2 Then owner1 = 2
+        If pl = 3 Then owner1 = 3
 
 
     End Sub
@@ -168,81 +168,81 @@ Public Class Form1
         
         Beep()
         PictureBox2.ImageLocation = Fotki(pl)
-        If pl = 1 Then b = 1
-        If pl = 2 Then b = 2
-        If pl = 3 Then b = 3
+        If pl = 1 Then owner2 = 1
+        If pl = 2 Then owner2 = 2
+        If pl = 3 Then owner2 = 3
 
     End Sub
     Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
         
         Beep()
         PictureBox3.ImageLocation = Fotki(pl)
-        If pl = 1 Then c = 1
-        If pl = 2 Then c = 2
-        If pl = 3 Then c = 3
+        If pl = 1 Then owner3 = 1
+        If pl = 2 Then owner3 = 2
+        If pl = 3 Then owner3 = 3
 
     End Sub
     Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
         
         Beep()
         PictureBox4.ImageLocation = Fotki(pl)
-        If pl = 1 Then d = 1
-        If pl = 2 Then d = 2
-        If pl = 3 Then d = 3
+        If pl = 1 Then owner4 = 1
+        If pl = 2 Then owner4 = 2
+        If pl = 3 Then owner4 = 3
 
     End Sub
     Private Sub PictureBox5_Click(sender As Object, e As EventArgs) Handles PictureBox5.Click
         
         Beep()
         PictureBox5.ImageLocation = Fotki(pl)
-        If pl = 1 Then j = 1
-        If pl = 2 Then j = 2
-        If pl = 3 Then j = 3
+        If pl = 1 Then owner5 = 1
+        If pl = 2 Then owner5 = 2
+        If pl = 3 Then owner5 = 3
 
     End Sub
     Private Sub PictureBox6_Click(sender As Object, e As EventArgs) Handles PictureBox6.Click
         
         Beep()
         PictureBox6.ImageLocation = Fotki(pl)
-        If pl = 1 Then f = 1
-        If pl = 2 Then f = 2
-        If pl = 3 Then f = 3
+        If pl = 1 Then owner6 = 1
+        If pl = 2 Then owner6 = 2
+        If pl = 3 Then owner6 = 3
 
     End Sub
     Private Sub PictureBox7_Click(sender As Object, e As EventArgs) Handles PictureBox7.Click
         
         Beep()
         PictureBox7.ImageLocation = Fotki(pl)
-        If pl = 1 Then g = 1
-        If pl = 2 Then g = 2
-        If pl = 3 Then g = 3
+        If pl = 1 Then owner7 = 1
+        If pl = 2 Then owner7 = 2
+        If pl = 3 Then owner7 = 3
 
     End Sub
     Private Sub PictureBox8_Click(sender As Object, e As EventArgs) Handles PictureBox8.Click
         
         Beep()
         PictureBox8.ImageLocation = Fotki(pl)
-        If pl = 1 Then h = 1
-        If pl = 2 Then h = 2
-        If pl = 3 Then h = 3
+        If pl = 1 Then owner8 = 1
+        If pl = 2 Then owner8 = 2
+        If pl = 3 Then owner8 = 3
 
     End Sub
     Private Sub PictureBox9_Click(sender As Object, e As EventArgs) Handles PictureBox9.Click
         
         Beep()
         PictureBox9.ImageLocation = Fotki(pl)
-        If pl = 1 Then i = 1
-        If pl = 2 Then i = 2
-        If pl = 3 Then i = 3
+        If pl = 1 Then owner9 = 1
+        If pl = 2 Then owner9 = 2
+        If pl = 3 Then owner9 = 3
 
     End Sub
     Private Sub Label3_Click(sender As Object, e As EventArgs) Handles Label3.Click
 
     End Sub
     ''' <summary>
-    ''' Clears all nine cells and the codes, and sets z to 0 so the next Computer press starts the
-    ''' demonstration from its first step. pl is kept, so the next cell click still places the last
-    ''' selected player's picture.
+    ''' Clears all nine cells and the owner codes, and sets computerStep to 0 so the next Computer
+    ''' press starts the demonstration from its first step. pl is kept, so the next cell click still
+    ''' places the last selected player's picture.
     ''' </summary>
     Private Sub GamesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GamesToolStripMenuItem.Click
         PictureBox1.ImageLocation = Fotki(0)
@@ -255,21 +255,21 @@ Public Class Form1
         PictureBox8.ImageLocation = Fotki(0)
         PictureBox9.ImageLocation = Fotki(0)
         Label3.Text = "Neu Spiel  "
-        a = 0
-        b = 0
-        c = 0
-        d = 0
-        j = 0
-        f = 0
-        g = 0
-        h = 0
-        i = 0
-        z = 0
+        owner1 = 0
+        owner2 = 0
+        owner3 = 0
+        owner4 = 0
+        owner5 = 0
+        owner6 = 0
+        owner7 = 0
+        owner8 = 0
+        owner9 = 0
+        computerStep = 0
 
     End Sub
     ''' <summary>
-    ''' Each press shows one scripted step chosen by z, then advances z. pl = 3 also makes later
-    ''' cell clicks place the computer picture.
+    ''' Each press shows one scripted step chosen by computerStep, then advances computerStep.
+    ''' pl = 3 also makes later cell clicks place the computer picture.
     ''' </summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
@@ -279,7 +279,7 @@ Public Class Form1
         ' Step 0 clears the board. Steps 1-3 fill boxes 5, 1 and 9, which is the 1-5-9 diagonal.
         ' Step 4 clears again, and steps 5-7 fill boxes 9, 3 and 6, which is the right column
         ' 3-6-9 on screen (bottom row in the numbering).
-        If z = 0 Then
+        If computerStep = 0 Then
             PictureBox1.ImageLocation = Fotki(0)
             PictureBox2.ImageLocation = Fotki(0)
             PictureBox3.ImageLocation = Fotki(0)
@@ -292,22 +292,22 @@ Public Class Form1
 
             Label3.Text = "Neu Computer Spiel Drucken Computer"
         End If
-        If z = 1 Then
+        If computerStep = 1 Then
             PictureBox5.ImageLocation = Fotki(3)
             Label3.Text = "Erste Linie  Drucken Computer "
         End If
-        If z = 2 Then
+        If computerStep = 2 Then
             PictureBox1.ImageLocation = Fotki(3)
             Label3.Text = "Erste Linie Drucken Computer "
 
         End If
 
-        If z = 3 Then
+        If computerStep = 3 Then
             PictureBox9.ImageLocation = Fotki(3)
             Label3.Text = "Erste Linie Computer Hat Gweonnen Drucken Computer"
         End If
 
-        If z = 4 Then
+        If computerStep = 4 Then
             PictureBox1.ImageLocation = Fotki(0)
             PictureBox2.ImageLocation = Fotki(0)
             PictureBox3.ImageLocation = Fotki(0)
@@ -319,23 +319,24 @@ Public Class Form1
             PictureBox9.ImageLocation = Fotki(0)
             Label3.Text = "Zweite Linie  Drucken Computer "
         End If
-        If z = 5 Then
+        If computerStep = 5 Then
             PictureBox9.ImageLocation = Fotki(3)
             Label3.Text = "Computer  Zweite Linie Drucken Computer "
 
         End If
-        If z = 6 Then
+        If computerStep = 6 Then
             PictureBox3.ImageLocation = Fotki(3)
             Label3.Text = "Computer  Zweite Linie  Drucken Computer"
         End If
-        If z = 7 Then
+        If computerStep = 7 Then
             PictureBox6.ImageLocation = Fotki(3)
             Label3.Text = "Computer  Hat Gewonnen Drucken Computer"
         End If
 
-        ' Step 8 clears the board and sets z to 0. The increment below then makes it 1, so the
-        ' cycle continues at step 1 and does not repeat the step 0 clear until the menu resets z.
-        If z = 8 Then
+        ' Step 8 clears the board and sets computerStep to 0. The increment below then makes it 1,
+        ' so the cycle continues at step 1 and does not repeat the step 0 clear until the menu
+        ' resets computerStep.
+        If computerStep = 8 Then
             PictureBox1.ImageLocation = Fotki(0)
             PictureBox2.ImageLocation = Fotki(0)
             PictureBox3.ImageLocation = Fotki(0)
@@ -346,13 +347,13 @@ Public Class Form1
             PictureBox8.ImageLocation = Fotki(0)
             PictureBox9.ImageLocation = Fotki(0)
             Label3.Text = "Jetz Drucken Sie Menu Hilfe -> Neu Spiel "
-            z = 0
+            computerStep = 0
 
         End If
 
         ' The increment runs after the branch for the current value, so one press runs exactly one
-        ' step. For example, with z = 3 the press shows box 9 and leaves z at 4.
-        z += 1
+        ' step. For example, with computerStep = 3 the press shows box 9 and leaves it at 4.
+        computerStep += 1
 
     End Sub
 
