@@ -277,8 +277,8 @@ Public Class Form1
         Beep()
 
         ' Step 0 clears the board. Steps 1-3 fill boxes 5, 1 and 9, which is the 1-5-9 diagonal.
-        ' Step 4 clears again, and steps 5-7 fill boxes 9, 3 and 6, which is the right column
-        ' 3-6-9 on screen (bottom row in the numbering).
+        ' Step 4 clears again, and steps 5-7 fill boxes 9, 3 and 6, which is the bottom row
+        ' 3-6-9 on screen (the last box of each column).
         If computerStep = 0 Then
             PictureBox1.ImageLocation = Fotki(0)
             PictureBox2.ImageLocation = Fotki(0)
